@@ -73,32 +73,16 @@ Public Class KalkulacioTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub UjSzamolas_ClearsAllFieldsAndTheGrid()
+    ' Új számolás előkészítése (Button2) and the left and right Fenti részadatok törlése (Button4, Button5).
+    <Theory>
+    <InlineData("Button2", ",,,,,,,")>
+    <InlineData("Button4", ",,,,1,1,1,3702")>
+    <InlineData("Button5", "1000,1200,1500,2,,,,3702")>
+    Public Sub ClearButtons_ClearTheirFieldsAndTheGrid(button As String, fieldsAfter As String)
         Using form = Filled()
             Press(form, "Button1")
-            Press(form, "Button2")
-            Assert.Equal(",,,,,,,", Texts(form))
-            Assert.Empty(Grid(form))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub TorlesLeft_ClearsRatesAndDeviation_KeepsHoursAndCost()
-        Using form = Filled()
-            Press(form, "Button1")
-            Press(form, "Button4")
-            Assert.Equal(",,,,1,1,1,3702", Texts(form))
-            Assert.Empty(Grid(form))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub TorlesRight_ClearsHours_KeepsTheRest()
-        Using form = Filled()
-            Press(form, "Button1")
-            Press(form, "Button5")
-            Assert.Equal("1000,1200,1500,2,,,,3702", Texts(form))
+            Press(form, button)
+            Assert.Equal(fieldsAfter, Texts(form))
             Assert.Empty(Grid(form))
         End Using
     End Sub
