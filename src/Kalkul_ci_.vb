@@ -5,10 +5,16 @@ Public Class Kalkuláció
     End Sub
 
     ''' <summary>
-    ''' CLng throws on an empty or non-numeric field, for example right after the clear buttons run,
-    ''' and it rounds fractional input to a whole number.
+    ''' Every field must hold a whole number; on an empty, non-numeric or fractional one a message is shown
+    ''' and nothing is calculated.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        For Each mezo As System.Windows.Forms.TextBox In {eminnorm, gyminnorm, tminnorm, elteres, egykolt, elmora, gyakora, trora}
+            If Not Int64.TryParse(mezo.Text, Nothing) Then
+                MsgBox("Minden mezőbe egész számot írjon!", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+        Next
         Dim egykoltseg As Int64
         Dim elmoraosszes As Int64 'elmélet órák száma
 

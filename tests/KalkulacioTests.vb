@@ -73,6 +73,25 @@ Public Class KalkulacioTests
         End Using
     End Sub
 
+    ' A field left empty by a clear button, or a fractional one, brings a message, which the timer closes, instead of
+    ' a crash or a rounded match.
+    <Theory>
+    <InlineData("")>
+    <InlineData("1.5")>
+    Public Sub Szamolas_FieldNotAWholeNumber_ShowsAMessage(hours As String)
+        Using form = Filled(), closer As New Timer With {.Interval = 300}
+            Dim message As Form = Nothing
+            AddHandler closer.Tick, Sub()
+                                        message = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(shown) shown IsNot form)
+                                        message?.Close()
+                                    End Sub
+            form.Controls("trora").Text = hours
+            closer.Start()
+            Press(form, "Button1")
+            Assert.NotNull(message)
+        End Using
+    End Sub
+
     ' Új számolás előkészítése (Button2) and the left and right Fenti részadatok törlése (Button4, Button5).
     <Theory>
     <InlineData("Button2", ",,,,,,,")>
