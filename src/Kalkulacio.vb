@@ -31,7 +31,7 @@ Public Class Kalkuláció
 
         Dim vegnorma As Int64
 
-        Dim i, ix1, ix2, i3x3 As Int64
+        Dim i1, i2, i3, troraosszes As Int64
         Dim indeces As Integer = tablazat.Rows.Add() ' hozzáad egy üres sort
 
         '- beadott adatok beolvasása
@@ -42,7 +42,7 @@ Public Class Kalkuláció
         egykoltseg = CLng(egykolt.Text)
         elmoraosszes = CLng(elmora.Text)
         gyakoraosszes = CLng(gyakora.Text)
-        i3x3 = CLng(trora.Text)
+        troraosszes = CLng(trora.Text)
         '- maxálási részadatok számítása
         egyesnorma = (elminnorma + maxelteres)
         ketesnorma = (gyminnorma + maxelteres)
@@ -53,18 +53,18 @@ Public Class Kalkuláció
         indeces = 0
         tablazat.Rows.Clear()
         '- ciklusok ahol a lehetséges egyesnormák megtalálhatók
-        For ix1 = elminnorma To egyesnorma Step 1
-            For ix2 = gyminnorma To ketesnorma Step 1
-                For i = tminnorma To haromasnorma Step 1
+        For i1 = elminnorma To egyesnorma Step 1
+            For i2 = gyminnorma To ketesnorma Step 1
+                For i3 = tminnorma To haromasnorma Step 1
                     ' Only an exact match with the target cost counts. Rates 1000, 1200 and 1500
                     ' with 10, 5 and 2 hours give 10000 + 6000 + 3000 = 19000.
-                    vegnorma = (ix1 * elmoraosszes + ix2 * gyakoraosszes + i * i3x3)
+                    vegnorma = (i1 * elmoraosszes + i2 * gyakoraosszes + i3 * troraosszes)
 
                     If vegnorma = egykoltseg Then
-                        tablazat.Rows.Insert(indeces, ix1, ix2, i)
-                        tablazat.Rows(indeces).Cells(0).Value = ix1
-                        tablazat.Rows(indeces).Cells(1).Value = ix2
-                        tablazat.Rows(indeces).Cells(2).Value = i
+                        tablazat.Rows.Insert(indeces, i1, i2, i3)
+                        tablazat.Rows(indeces).Cells(0).Value = i1
+                        tablazat.Rows(indeces).Cells(1).Value = i2
+                        tablazat.Rows(indeces).Cells(2).Value = i3
                         indeces = indeces + 1
                     End If
 
